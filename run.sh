@@ -1,5 +1,4 @@
 #!/bin/sh
-# Serves the site at http://127.0.0.1:8080/Theatre/TheatreBooking.aspx
 cd "$(dirname "$0")"
 PATH=$PWD/stubs:$PATH fastcgi-mono-server4 /applications=/:src /socket=tcp:127.0.0.1:9000 &
 exec nginx -p "$PWD" -c nginx.conf
